@@ -388,11 +388,14 @@ Public Class Form1
 
                 If RR = 0 Then
                     ' With no resistor, 10^20 is stored as a marker value; the display code below
-                    ' shows "na" for it and later resets RP to zero.
+                    ' shows "na" for it and later resets RP to zero; Z = 1 / (jB) leaves X = 1 / XP.
                     RP = 10 ^ 20
+                    XP = 1 / XP
                 Else
-                    ' Otherwise RP holds the reciprocal of the resistance.
-                    RP = 1 / RR
+                    ' Z = 1 / (G + jB) with G = 1 / RR and XP = -B gives (G + jXP) / (G^2 + XP^2).
+                    D1 = (1 / RR) ^ 2 + XP ^ 2
+                    RP = (1 / RR) / D1
+                    XP = XP / D1
                 End If
 
             Else : readZ()
