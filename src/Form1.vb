@@ -392,9 +392,10 @@ Public Class Form1
                     RP = 10 ^ 20
                     XP = 1 / XP
                 Else
-                    ' Z = 1 / (G + jB) with G = 1 / RR and XP = -B gives (G + jXP) / (G^2 + XP^2).
-                    D1 = (1 / RR) ^ 2 + XP ^ 2
-                    RP = (1 / RR) / D1
+                    ' RP first holds G = 1 / RR; with XP = -B, Z = 1 / (G + jB) = (G + jXP) / (G^2 + XP^2).
+                    RP = 1 / RR
+                    D1 = RP ^ 2 + XP ^ 2
+                    RP = RP / D1
                     XP = XP / D1
                 End If
 
