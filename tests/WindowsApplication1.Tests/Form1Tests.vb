@@ -137,7 +137,8 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' With a resistor the result is 1 / (G + jB); without one R shows "na" and X is 1 / B alone.
+    ''' With a resistor the result is 1 / (G + jB); without one R shows "na" and X is 1 / B alone;
+    ''' a 100 ohm resistor alone shows 100, not its admittance 0.01.
     ''' </summary>
     <Fact>
     Sub ParallelFromRLCValuesIsTheImpedanceNotTheAdmittance()
@@ -154,6 +155,11 @@ Public Class Form1Tests
                      Assert.Equal("na", f.TextBox30.Text)
                      Shows(103.8, f.TextBox28, f.TextBox27)
                      Assert.Equal("90", f.TextBox24.Text)
+                     f.CheckBox1.Checked = True : f.CheckBox2.Checked = False : f.CheckBox3.Checked = False
+                     Click(f, f.parallel, f.Button11)
+                     Shows(100, f.TextBox30, f.TextBox29)
+                     Assert.Equal("na", f.TextBox28.Text)
+                     Assert.Equal("0.0000", f.TextBox24.Text)
                  End Sub)
     End Sub
 
