@@ -104,7 +104,7 @@ Public Class Form1
     ''' Switches to RLC entry by showing Panel1, hiding the Z panel and enabling Button3, whose
     ''' handler reads only RLC values, then updates the diagram for the current tab.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RLCButton.CheckedChanged
+    Private Sub RLCButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RLCButton.CheckedChanged
         'sets up the series calculations panel
         Button7.Text = "Solve from RLC values"
         Button11.Text = "Solve from RLC values"
@@ -184,7 +184,7 @@ Public Class Form1
     ''' and Z2 (Panel6 or Panel5); readZ decides which boxes to read from the radio buttons, not
     ''' from the panel state.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Panel3.Enabled = True
         Panel4.Enabled = False
     End Sub
