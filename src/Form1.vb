@@ -73,7 +73,7 @@ Public Class Form1
             If RLCButton.Checked = True Then
                 PictureBox1.Image = My.Resources.SeriesRLC
             ElseIf ZButton.Checked = True Then
-                PictureBox1.Image = My.Resources.ZeriesZ
+                PictureBox1.Image = My.Resources.SeriesZ
             End If
         End If
         ' The tab page is named "parallel" in lower case, and this test still matches it only
@@ -91,7 +91,7 @@ Public Class Form1
         If RLCButton.Checked = True Then
             PictureBox1.Image = My.Resources.SeriesRLC
         ElseIf ZButton.Checked = True Then
-            PictureBox1.Image = My.Resources.ZeriesZ
+            PictureBox1.Image = My.Resources.SeriesZ
         End If
         Me.Refresh()
     End Sub
@@ -119,7 +119,7 @@ Public Class Form1
             If RLCButton.Checked = True Then
                 PictureBox1.Image = My.Resources.SeriesRLC
             ElseIf ZButton.Checked = True Then
-                PictureBox1.Image = My.Resources.ZeriesZ
+                PictureBox1.Image = My.Resources.SeriesZ
             End If
         End If
 
@@ -153,7 +153,7 @@ Public Class Form1
             If RLCButton.Checked = True Then
                 PictureBox1.Image = My.Resources.SeriesRLC
             ElseIf ZButton.Checked = True Then
-                PictureBox1.Image = My.Resources.ZeriesZ
+                PictureBox1.Image = My.Resources.SeriesZ
             End If
         End If
         ' parallel calculations

@@ -28,9 +28,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property ZeriesZ() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property SeriesZ() As Global.System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("ZeriesZ"), Global.System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("SeriesZ"), Global.System.Drawing.Bitmap)
             End Get
         End Property
 
