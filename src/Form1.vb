@@ -596,7 +596,7 @@ Public Class Form1
         'RCTime and LRTIme constant presentation
 
         pi = 3.14159
-        Dim RC, LR, wr As Single
+        Dim RC, LR, fr As Single
 
         Try
             'read the value of RR,CC and LL
@@ -630,14 +630,14 @@ Public Class Form1
                 TextBox23.Text = power
             End If
 
-            ' ------------   wr for RLC resonance ----------------------
+            ' ------------   fr for RLC resonance ----------------------
             'write the frequency
 300:
             If CheckBox2.Checked = False Or CheckBox3.Checked = False Then
                 TextBox19.Text = "-----"
-            Else : wr = 1 / ((((2 * pi) ^ 2) * LL * CC) ^ 0.5)
-                power = Int(Math.Log10(Math.Abs(wr)))
-                answer = (wr) / (10 ^ power)
+            Else : fr = 1 / ((((2 * pi) ^ 2) * LL * CC) ^ 0.5)
+                power = Int(Math.Log10(Math.Abs(fr)))
+                answer = (fr) / (10 ^ power)
                 TextBox19.Text = answer.ToString("F4")
                 TextBox42.Text = power
             End If
